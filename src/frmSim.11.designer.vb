@@ -1,0 +1,62 @@
+Partial Class frmSim
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkAmp1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedSTA As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSMedSTA As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedDEX As System.Windows.Forms.CheckBox
+    Friend WithEvents chkUpcut As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSMedDEX As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedINT As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSMedINT As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedMAtk As System.Windows.Forms.CheckBox
+    Friend WithEvents chkVelocity As System.Windows.Forms.CheckBox
+    Friend WithEvents chkHamstern As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEel As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedSTR As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSMedSTR As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedASpd As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBlueBalloon As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedCritDmg As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBeauDK As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedCritRate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedResist As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSMedDef As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedHitRate As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedDef As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedEvade As System.Windows.Forms.CheckBox
+    Friend WithEvents chkGreenCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPinkBalloon As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBeauFL As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedMotion As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSkyBlueCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBeauSM As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMedMP As System.Windows.Forms.CheckBox
+    Friend WithEvents chkGrayCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWhiteCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPurpleCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkYellowCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkOrangeCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRedCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPinkCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkBlueCC As System.Windows.Forms.CheckBox
+    Friend WithEvents chkYellowBalloon As System.Windows.Forms.CheckBox
+    Friend WithEvents chkLinkAttack As System.Windows.Forms.CheckBox
+    Friend WithEvents lblCodeWarning As System.Windows.Forms.Label
+    Friend WithEvents btnLoadCode As System.Windows.Forms.Button
+    Friend WithEvents nudDanger As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents btnClearBuffs As System.Windows.Forms.Button
+    Friend WithEvents btnOptimizeBuffs As System.Windows.Forms.Button
+    Friend WithEvents tabAbout As System.Windows.Forms.TabPage
+    Friend WithEvents txtAbout As System.Windows.Forms.TextBox
+    Friend WithEvents lstHatAwakeVal3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstHatAwakeType3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstHatAwakeVal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstHatAwakeType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstHatAwakeVal1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents lstHatAwakeType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstBootAwakeVal3 As System.Windows.Forms.ComboBox
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmSim
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lstGauntAwakeVal3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstBootAwakeType3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstGauntAwakeType3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstBootAwakeVal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstGauntAwakeVal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstBootAwakeType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstGauntAwakeType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstBootAwakeVal1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstGauntAwakeVal1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents lstBootAwakeType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents lstGauntAwakeType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents lstPetAwakenVal3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstPetAwakenType3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstPetAwakenVal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstPetAwakenType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstPetAwakenVal1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstPetAwakenType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri0 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri0 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSuitBlessVal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSuitBlessVal1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSuitBlessVal0 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSuitBlessType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSuitBlessType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstSuitBlessType0 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri9 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri8 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri7 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri6 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri5 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri4 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValPri1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri9 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri8 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri7 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri6 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri5 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri4 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypePri1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents lstCardValSec9 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec8 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec7 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec6 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmSim
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lstCardValSec5 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec4 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardValSec0 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec9 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec8 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec7 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec6 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec5 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec4 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCardTypeSec0 As System.Windows.Forms.ComboBox
+    Friend WithEvents chkLord As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSugar As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFlash As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFUN As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFOR As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFLY As System.Windows.Forms.CheckBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents lstCharDummy As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents lstServer As System.Windows.Forms.ComboBox
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents chkExpand As System.Windows.Forms.CheckBox
+    Friend WithEvents lblLinkers As System.Windows.Forms.Label
+    Friend WithEvents txtLinkers As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmdBuffPang As System.Windows.Forms.Button
+    Friend WithEvents cmdBuffAss As System.Windows.Forms.Button
+    Friend WithEvents cmdBuffRM As System.Windows.Forms.Button
+    Friend WithEvents cmdMaxSkV As System.Windows.Forms.Button
+    Friend WithEvents cmdMaxSkS As System.Windows.Forms.Button
+    Friend WithEvents cmdMaxSkF As System.Windows.Forms.Button
+    Friend WithEvents txtName As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdDebug As System.Windows.Forms.Button
+    Friend WithEvents cmdHelpLink As System.Windows.Forms.Button
+    Friend WithEvents chkPumpkin As System.Windows.Forms.CheckBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents lstCSPetAwakenVal3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCSPetAwakenType3 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCSPetAwakenVal2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCSPetAwakenType2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCSPetAwakenVal1 As System.Windows.Forms.ComboBox
+End Class
