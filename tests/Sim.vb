@@ -1,0 +1,23 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Opens frmSim as the program does (New, then Show raises Load) and reaches its Private
+''' members by name.
+''' </summary>
+Friend Module Sim
+    Friend Function Open() As frmSim
+        Dim f As New frmSim()
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Friend Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Dim m As MethodInfo = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public)
+        Return m.Invoke(target, args)
+    End Function
+
+    Friend Function GetField(ByVal target As Object, ByVal name As String) As Object
+        Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).GetValue(target)
+    End Function
+End Module
