@@ -30,4 +30,11 @@ Partial Public Class frmSim
     Private Sub checkSuit()
     End Sub
 
+    ''' <summary>
+    ''' Adds what the equipment gives to bonuses (by attribute id): item attributes, statting,
+    ''' awakenings, blessings, sockets, cards, rings, earrings, necklace and set effects.
+    ''' </summary>
+    Private Sub sumEquipment(ByRef bonuses() As Integer)
+    End Sub
+
 End Class

@@ -8,4 +8,22 @@ Partial Public Class frmSim
     Private Sub checkPet()
     End Sub
 
+    ''' <summary>
+    ''' Adds the chosen buffs (getSkill) to bonuses, by attribute id.
+    ''' </summary>
+    Private Sub sumBuffs(ByRef bonuses() As Integer)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the pet (its tier levels and awakenings) to bonuses, by attribute id.
+    ''' </summary>
+    Private Sub sumPet(ByRef bonuses() As Integer)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the ticked Limited-tab consumables to bonuses, by attribute id.
+    ''' </summary>
+    Private Sub sumLimited(ByRef bonuses() As Integer)
+    End Sub
+
 End Class

@@ -19,6 +19,10 @@ Partial Public Class frmSim
 
     Private Function addUpBonuses(ByVal showText As Boolean, ByRef report As String) As Integer()
         Dim bonuses(MAX_ATR) As Integer
+        sumEquipment(bonuses)
+        sumBuffs(bonuses)
+        sumPet(bonuses)
+        sumLimited(bonuses)
         Return bonuses
     End Function
 
