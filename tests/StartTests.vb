@@ -14,6 +14,24 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub WindowOpensWithEveryListFilledAndANewCharacter()
+        Using f = Sim.Open()
+            Dim empty = Sim.AllControls(f).OfType(Of ComboBox)().Where(Function(c) c.Items.Count = 0 AndAlso c IsNot f.lstMobs AndAlso c IsNot f.txtName AndAlso Not c.Name.StartsWith("lstSkill") AndAlso Not c.Name.StartsWith("lstBuffLv") AndAlso c IsNot f.lstSecName).Select(Function(c) c.Name).ToArray()
+            Assert.Empty(empty)
+            Assert.Equal(121, f.lstLevel.Items.Count)
+            Assert.Equal("1", f.lstLevel.SelectedItem.Value)
+            Assert.Equal("Vagrant", f.lstJob.Text)
+            For Each stat In {f.lstSTR, f.lstSTA, f.lstDEX, f.lstINT}
+                Assert.Equal("15", stat.SelectedItem.Value)
+            Next
+            Assert.Equal("Custom code...", f.lstCharacters.Text)
+            Dim rows = CType(Sim.GetField(f, "bonusText"), TextBox())
+            Assert.Equal(74, rows.Length)
+            Assert.True(rows.Skip(1).All(Function(t) t.Parent Is f.tabManBonus))
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Mono hands a URL to xdg-open (stubs/xdg-open here) where its build allows that; Debian's
     ''' Mono refuses the hand-over and Process.Start throws, and then the link stays unvisited.
