@@ -14,7 +14,6 @@ Partial Public Class frmSim
         checkSuit()
         checkSetRefine()
         checkPet()
-        checkPetTime()
         generateReport()
         setNiceCode(getCharacterCode())
     End Sub
@@ -73,10 +72,11 @@ Partial Public Class frmSim
         c.dex += Fix(c.dex * (bonuses(7) + bonuses(10)) / 100)
         c.int += Fix(c.int * (bonuses(9) + bonuses(10)) / 100)
 
-        ' A new vagrant (level 1, all stats 15) has 230 HP, 63 MP and 32 FP.
-        c.hp = Fix(fHP(job) * c.lv / 2 * (c.lv + 1) / 4 * (1 + c.sta / 50) + c.sta * 10 + 80) + bonuses(1)
-        c.mp = Fix((c.lv * 2 + c.int * 8) * fMP(job) + 22 + c.int * fMP(job))
-        c.fp = Fix((c.lv * 2 + c.sta * 6) * fFP(job) + c.sta * fFP(job))
+        ' A new vagrant (level 1, all stats 15) has 230 HP, 63 MP and 32 FP. Flat bonuses, then
+        ' percents (ids 15 HP%, 20 MP%).
+        c.hp = Fix((Fix(fHP(job) * c.lv / 2 * (c.lv + 1) / 4 * (1 + c.sta / 50) + c.sta * 10 + 80) + bonuses(1)) * (1 + bonuses(15) / 100))
+        c.mp = Fix((Fix((c.lv * 2 + c.int * 8) * fMP(job) + 22 + c.int * fMP(job)) + bonuses(60)) * (1 + bonuses(20) / 100))
+        c.fp = Fix((c.lv * 2 + c.sta * 6) * fFP(job) + c.sta * fFP(job)) + bonuses(61)
 
         ' The weapon's range with what the stats add for its kind, both raised by the refine
         ' multiplier, then the refine's own plus. The bare hand is an item of range 1 ~ 2 (the
@@ -87,9 +87,9 @@ Partial Public Class frmSim
         Dim plus As Integer
         Select Case weapon.type
             Case 1 'sword
-                plus = Fix((c.str - 12) * 4.5 + c.lv * 1.1) + bonuses(5)
+                plus = Fix((c.str - 12) * 4.5 + c.lv * 1.1) + bonuses(5) + bonuses(50 + weapon.hands)
             Case 2 'axe
-                plus = Fix((c.str - 12) * 5.5 + c.lv * 1.2) + bonuses(6)
+                plus = Fix((c.str - 12) * 5.5 + c.lv * 1.2) + bonuses(6) + bonuses(50 + weapon.hands)
             Case 5 'stick
                 plus = Fix((c.str - 10) * 3.0 + c.lv * 1.3)
             Case 6 'knuckle
@@ -105,8 +105,9 @@ Partial Public Class frmSim
         End Select
         Dim lower As Integer = Fix((weapon.lower + plus) * getWeapMul(refine, weapon.rare)) + Fix(refine ^ 1.5)
         Dim upper As Integer = Fix((weapon.upper + plus) * getWeapMul(refine, weapon.rare)) + Fix(refine ^ 1.5)
-        c.atk = upper + bonuses(28)
-        c.avgAtk = (lower + upper) \ 2 + bonuses(28)
+        ' Attack% (16) raises the range, flat attack (28) adds after it.
+        c.atk = Fix(upper * (1 + bonuses(16) / 100)) + bonuses(28)
+        c.avgAtk = Fix((lower + upper) \ 2 * (1 + bonuses(16) / 100)) + bonuses(28)
 
         ' Speed from the job, DEX and level; the item table holds no weapon speed, so every hand
         ' counts the bare hand's 0.07. Shown as half the speed in percent; id 12 is stored x20.
@@ -120,7 +121,7 @@ Partial Public Class frmSim
         ' A quarter of the armor's middle defense (range by 1 + refine / 50 and refine ^ 1.5) adds
         ' to what level, STA and job give.
         Dim armor As Integer = getArmorDefense(lstSuitName, lstSuitRefine) + getArmorDefense(lstHelmName, lstHelmRefine) + getArmorDefense(lstGauntName, lstGauntRefine) + getArmorDefense(lstBootName, lstBootRefine) + getArmorDefense(lstSecName, lstSecRefine)
-        c.def = Math.Max(0, Fix((c.lv * 2 + c.sta \ 2) / 2.8 - 4 + (c.sta - 14) * fDef(job)) + armor \ 4 + bonuses(3))
+        c.def = Fix(Math.Max(0, Fix((c.lv * 2 + c.sta \ 2) / 2.8 - 4 + (c.sta - 14) * fDef(job)) + armor \ 4 + bonuses(3)) * (1 + bonuses(17) / 100))
 
         c.mblk = Fix(c.dex / 8 * fBlock(job)) + bonuses(22)
         c.rblk = Fix(c.dex / 8 * fBlock(job)) + bonuses(22)
