@@ -18,6 +18,17 @@ Public Class SummaryTests
     End Sub
 
     <Fact>
+    Public Sub BuffAndConsumableChangeTheirFigures()
+        Using f = Sim.Open()
+            f.lstBuff1.SelectedIndex = f.lstBuff1.FindStringExact("*Beef Up")
+            Assert.Contains("STR 35  STA 15", f.txtOut.Text)
+            Assert.Contains("HP 230  MP 63", f.txtOut.Text)
+            f.chkEel.Checked = True
+            Assert.Contains("HP 345  MP 63", f.txtOut.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ManualBonusAndApplyChangeTheSummary()
         Using f = Sim.Open()
             ApplyBonus(f, 25, "10")
@@ -40,10 +51,11 @@ Public Class SummaryTests
     Public Sub EachCheckBoxAddsItsSection()
         Using f = Sim.Open()
             f.lstPriName.SelectedIndex = 7
+            f.lstBuff1.SelectedIndex = f.lstBuff1.FindStringExact("*Beef Up")
             ApplyBonus(f, 28, "9")
             Dim totals = CStr(Sim.CallPrivate(f, "getAttributeText", 28, 9))
             For Each section In {New With {.Box = f.chkAllItems, .Text = "== Items ==" & vbNewLine & f.lstPriName.Text},
-                                 New With {.Box = f.chkAllTimed, .Text = "== Timed Effects ==" & vbNewLine & f.chkTicket.Text},
+                                 New With {.Box = f.chkAllTimed, .Text = "== Timed Effects ==" & vbNewLine & "*Beef Up Lv 20: " & f.lblBuff1.Text & vbNewLine & f.chkTicket.Text},
                                  New With {.Box = f.chkAllBonuses, .Text = "== Grand Totals ==" & vbNewLine & totals}}
                 section.Box.Checked = True
                 Assert.Contains(section.Text, f.txtOut.Text)
