@@ -204,10 +204,10 @@ Partial Public Class frmSim
     ''' <summary>
     ''' The attribute id of an awakening or blessing code (setAwakeValues, setBlessValues): 1 STR,
     ''' 2 STA, 3 DEX, 4 INT, 5 HP, 6 MP, 7 FP, 8 Attack, 9 Defense, 10 Critical Rate%, 11 Attack
-    ''' Speed (stored x20, as id 12), 12 Hit Rate%, 13 Critical Damage%, 14 Speed%.
+    ''' Speed (stored x20, as id 12), 12 Hit Rate%, 13 Casting Speed (as 27), 14 Critical Damage%.
     ''' </summary>
     Private Function awakeAttribute(ByVal code As Integer) As Integer
-        Dim ids() As Integer = {0, 4, 25, 11, 13, 1, 60, 61, 28, 3, 8, 12, 14, 26, 2}
+        Dim ids() As Integer = {0, 4, 25, 11, 13, 1, 60, 61, 28, 3, 8, 12, 14, 27, 26}
         Return ids(code)
     End Function
 
