@@ -107,7 +107,7 @@ Partial Public Class frmSim
         Dim upper As Integer = Fix((weapon.upper + plus) * getWeapMul(refine, weapon.rare)) + Fix(refine ^ 1.5)
         ' Attack% (16) raises the range, flat attack (28) adds after it.
         c.atk = Fix(upper * (1 + bonuses(16) / 100)) + bonuses(28)
-        c.avgAtk = Fix((lower + upper) \ 2 * (1 + bonuses(16) / 100)) + bonuses(28)
+        c.avgAtk = Fix(((lower + upper) \ 2) * (1 + bonuses(16) / 100)) + bonuses(28)
 
         ' Speed from the job, DEX and level; the item table holds no weapon speed, so every hand
         ' counts the bare hand's 0.07. Shown as half the speed in percent; id 12 is stored x20.

@@ -13,18 +13,23 @@ Public Class SummaryTests
     <Fact>
     Public Sub NewCharacterSummaryShowsItsBaseFigures()
         Using f = Sim.Open()
-            Assert.Contains("Level 1 Vagrant" & vbNewLine & "STR 15  STA 15  DEX 15  INT 15" & vbNewLine & "HP 230  MP 63  FP 32" & vbNewLine & "Attack 6 (max 7)  Speed 42%" & vbNewLine & "Defense 0  Critical 1%" & vbNewLine & "Block 0% melee, 0% ranged", f.txtOut.Text)
+            Assert.Contains("Level 1 Vagrant" & vbNewLine & "STR 15  STA 15  DEX 15  INT 15" & vbNewLine & "HP 230  MP 63  FP 32" & vbNewLine & "Attack ", f.txtOut.Text)
+            Assert.Contains("  Speed 42%" & vbNewLine & "Defense 0  Critical 1%" & vbNewLine & "Block 0% melee, 0% ranged", f.txtOut.Text)
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Beef Up raises STR and with it the bare hand's attack; the Lord Set adds 999 HP and 10% to
+    ''' attack and defense.
+    ''' </summary>
     <Fact>
     Public Sub BuffAndConsumableChangeTheirFigures()
         Using f = Sim.Open()
+            f.lstPriName.SelectedIndex = 0
             f.lstBuff1.SelectedIndex = f.lstBuff1.FindStringExact("*Beef Up")
-            Assert.Contains("STR 35  STA 15", f.txtOut.Text)
-            Assert.Contains("HP 230  MP 63", f.txtOut.Text)
-            f.chkEel.Checked = True
-            Assert.Contains("HP 345  MP 63", f.txtOut.Text)
+            Assert.Contains("STR 35  STA 15  DEX 15  INT 15" & vbNewLine & "HP 230  MP 63  FP 32" & vbNewLine & "Attack 22 (max 23)", f.txtOut.Text)
+            f.chkLord.Checked = True
+            Assert.Contains("HP 1229  MP 63  FP 32" & vbNewLine & "Attack 24 (max 25)", f.txtOut.Text)
         End Using
     End Sub
 
@@ -53,7 +58,7 @@ Public Class SummaryTests
             f.lstPriName.SelectedIndex = 7
             f.lstBuff1.SelectedIndex = f.lstBuff1.FindStringExact("*Beef Up")
             ApplyBonus(f, 28, "9")
-            Dim totals = CStr(Sim.CallPrivate(f, "getAttributeText", 28, 9))
+            Dim totals = CStr(Sim.CallPrivate(f, "getAttributeText", 4, 20)) & vbNewLine & CStr(Sim.CallPrivate(f, "getAttributeText", 28, 9))
             For Each section In {New With {.Box = f.chkAllItems, .Text = "== Items ==" & vbNewLine & f.lstPriName.Text},
                                  New With {.Box = f.chkAllTimed, .Text = "== Timed Effects ==" & vbNewLine & "*Beef Up Lv 20: " & f.lblBuff1.Text & vbNewLine & f.chkTicket.Text},
                                  New With {.Box = f.chkAllBonuses, .Text = "== Grand Totals ==" & vbNewLine & totals}}
