@@ -86,20 +86,20 @@ Partial Public Class frmSim
         Dim refine As Integer = lstPriRefine.SelectedItem.Value
         Dim plus As Integer
         Select Case weapon.type
-            Case 1 'sword
+            Case 1, 3 'sword, big sword
                 plus = Fix((c.str - 12) * 4.5 + c.lv * 1.1) + bonuses(5) + bonuses(50 + weapon.hands)
-            Case 2 'axe
+            Case 2, 4 'axe, big axe
                 plus = Fix((c.str - 12) * 5.5 + c.lv * 1.2) + bonuses(6) + bonuses(50 + weapon.hands)
-            Case 5 'stick
-                plus = Fix((c.str - 10) * 3.0 + c.lv * 1.3)
-            Case 6 'knuckle
-                plus = Fix((c.str - 10) * 5.0 + c.lv * 1.2) + bonuses(55)
-            Case 4 'wand
+            Case 6 'wand
                 plus = Fix((c.int - 10) * 6.0 + c.lv * 1.2)
-            Case 8 'yo-yo
-                plus = Fix((c.str - 12) * 4.2 + c.lv * 1.1) + bonuses(18) + bonuses(53)
-            Case 7 'bow
+            Case 7 'stick
+                plus = Fix((c.str - 10) * 3.0 + c.lv * 1.3)
+            Case 8 'knuckle
+                plus = Fix((c.str - 10) * 5.0 + c.lv * 1.2) + bonuses(55)
+            Case 9 'bow
                 plus = Fix(((c.dex - 14) * 4.0 + c.lv * 1.3 + c.str * 0.2) * 0.7) + bonuses(19) + bonuses(54)
+            Case 10 'yo-yo
+                plus = Fix((c.str - 12) * 4.2 + c.lv * 1.1) + bonuses(18) + bonuses(53)
             Case Else 'staff, bare hand
                 plus = Fix((c.str - 10) * 0.8 + c.lv * 1.1)
         End Select
