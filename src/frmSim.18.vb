@@ -215,12 +215,16 @@ Partial Public Class frmSim
     End Sub
 
     ''' <summary>
-    ''' Earrings and necklaces raise what their name tells ("Attack Earring": Attack) by
-    ''' getAccessoryBonus.
+    ''' Attribute ids of the earrings (Attack, Defense, HP, Critical Rate) and the necklaces (Magic
+    ''' Attack, HP, Defense, Hit Rate) by their list values 1 to 4; each gives getAccessoryBonus.
     ''' </summary>
-    Private Sub setAccessoryDesc(ByRef lstName As ComboBox, ByRef lstRefine As ComboBox, ByRef lblDesc As Label, ByVal kind As String)
+    Private ReadOnly earringAttributes() As Integer = {0, 28, 3, 1, 8}
+    Private ReadOnly necklaceAttributes() As Integer = {0, 33, 1, 3, 14}
+
+    Private Sub setAccessoryDesc(ByRef lstName As ComboBox, ByRef lstRefine As ComboBox, ByRef lblDesc As Label, ByVal attributes() As Integer)
         lblDesc.Text = ""
-        If CInt(lstName.SelectedItem.Value) > 0 Then lblDesc.Text = Replace(lstName.SelectedItem.Text, kind, " +") & getAccessoryBonus(CInt(lstRefine.SelectedItem.Value)).ToString & vbCrLf
+        Dim kind As Integer = CInt(lstName.SelectedItem.Value)
+        If kind > 0 Then lblDesc.Text = getAttributeText(attributes(kind), getAccessoryBonus(CInt(lstRefine.SelectedItem.Value))) & vbCrLf
     End Sub
 #End Region
 
@@ -271,12 +275,9 @@ Partial Public Class frmSim
         Dim stats() As Integer = {0, 4, 25, 11, 13}
         ' Awakening and blessing codes 1 to 14: STR, STA, DEX, INT, HP, MP, FP, Attack, Defense,
         ' Critical Rate, Attack Speed, Hit Rate, Casting Speed, Critical Damage.
-        Dim awakes() As Integer = {0, 4, 25, 11, 13, 1, 59, 60, 28, 3, 8, 12, 14, 27, 26}
+        Dim awakes() As Integer = {0, 4, 25, 11, 13, 1, 61, 62, 28, 3, 8, 12, 14, 27, 26}
         ' Card elements Fire, Water, Electric, Wind, Land raise their mastery by the grade (D 1 to A 4).
         Dim cards() As Integer = {0, 31, 45, 30, 32, 44}
-        ' Earrings: Attack, Defense, HP, Critical; necklaces: Magic Attack, HP, Defense, Hit Rate.
-        Dim earrings() As Integer = {0, 28, 3, 1, 8}
-        Dim necklaces() As Integer = {0, 33, 1, 3, 14}
 
         Dim items() As ComboBox = {lstPriName, lstSecName, lstSuitName, lstHelmName, lstGauntName, lstBootName, lstMaskName, lstCloakName}
         ' Statting (two type and value pairs) and awakenings (three pairs) of the first six.
@@ -334,9 +335,9 @@ Partial Public Class frmSim
                 If kind = stat OrElse kind > 4 Then bonuses(stats(stat)) += amount
             Next
         Next
-        If CInt(lstEar1Name.SelectedItem.Value) > 0 Then bonuses(earrings(CInt(lstEar1Name.SelectedItem.Value))) += getAccessoryBonus(CInt(lstEar1Refine.SelectedItem.Value))
-        If CInt(lstEar2Name.SelectedItem.Value) > 0 Then bonuses(earrings(CInt(lstEar2Name.SelectedItem.Value))) += getAccessoryBonus(CInt(lstEar2Refine.SelectedItem.Value))
-        If CInt(lstNecklaceName.SelectedItem.Value) > 0 Then bonuses(necklaces(CInt(lstNecklaceName.SelectedItem.Value))) += getAccessoryBonus(CInt(lstNecklaceRefine.SelectedItem.Value))
+        If CInt(lstEar1Name.SelectedItem.Value) > 0 Then bonuses(earringAttributes(CInt(lstEar1Name.SelectedItem.Value))) += getAccessoryBonus(CInt(lstEar1Refine.SelectedItem.Value))
+        If CInt(lstEar2Name.SelectedItem.Value) > 0 Then bonuses(earringAttributes(CInt(lstEar2Name.SelectedItem.Value))) += getAccessoryBonus(CInt(lstEar2Refine.SelectedItem.Value))
+        If CInt(lstNecklaceName.SelectedItem.Value) > 0 Then bonuses(necklaceAttributes(CInt(lstNecklaceName.SelectedItem.Value))) += getAccessoryBonus(CInt(lstNecklaceRefine.SelectedItem.Value))
 
         Dim pieces As Integer
         Dim armorSet As setArmor = getArmorSet(pieces)
@@ -817,19 +818,19 @@ Partial Public Class frmSim
     Private Sub lstEar1Name_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstEar1Name.SelectedIndexChanged, lstEar1Refine.SelectedIndexChanged
         If LOCK AndAlso sender IsNot Nothing Then Exit Sub
         If sender IsNot Nothing Then LOCK = True
-        setAccessoryDesc(lstEar1Name, lstEar1Refine, lblEar1Desc, " Earring")
+        setAccessoryDesc(lstEar1Name, lstEar1Refine, lblEar1Desc, earringAttributes)
         If sender IsNot Nothing Then runCharacterCheck() : LOCK = False
     End Sub
     Private Sub lstEar2Name_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstEar2Name.SelectedIndexChanged, lstEar2Refine.SelectedIndexChanged
         If LOCK AndAlso sender IsNot Nothing Then Exit Sub
         If sender IsNot Nothing Then LOCK = True
-        setAccessoryDesc(lstEar2Name, lstEar2Refine, lblEar2Desc, " Earring")
+        setAccessoryDesc(lstEar2Name, lstEar2Refine, lblEar2Desc, earringAttributes)
         If sender IsNot Nothing Then runCharacterCheck() : LOCK = False
     End Sub
     Private Sub lstNecklaceName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstNecklaceName.SelectedIndexChanged, lstNecklaceRefine.SelectedIndexChanged
         If LOCK AndAlso sender IsNot Nothing Then Exit Sub
         If sender IsNot Nothing Then LOCK = True
-        setAccessoryDesc(lstNecklaceName, lstNecklaceRefine, lblNecklaceDesc, " Necklace")
+        setAccessoryDesc(lstNecklaceName, lstNecklaceRefine, lblNecklaceDesc, necklaceAttributes)
         If sender IsNot Nothing Then runCharacterCheck() : LOCK = False
     End Sub
     ''' <summary>
