@@ -273,9 +273,6 @@ Partial Public Class frmSim
     Private Sub sumEquipment(ByRef bonuses() As Integer)
         ' Stat codes 1 to 4 are STR, STA, DEX and INT.
         Dim stats() As Integer = {0, 4, 25, 11, 13}
-        ' Awakening and blessing codes 1 to 14: STR, STA, DEX, INT, HP, MP, FP, Attack, Defense,
-        ' Critical Rate, Attack Speed, Hit Rate, Casting Speed, Critical Damage.
-        Dim awakes() As Integer = {0, 4, 25, 11, 13, 1, 61, 62, 28, 3, 8, 12, 14, 27, 26}
         ' Card elements Fire, Water, Electric, Wind, Land raise their mastery by the grade (D 1 to A 4).
         Dim cards() As Integer = {0, 31, 45, 30, 32, 44}
 
@@ -299,7 +296,7 @@ Partial Public Class frmSim
                     If a < 4 Then
                         bonuses(stats(CInt(options(s)(a).SelectedItem.Value))) += CInt(options(s)(a + 1).SelectedItem.Value)
                     Else
-                        bonuses(awakes(CInt(options(s)(a).SelectedItem.Value))) += CInt(options(s)(a + 1).SelectedItem.Value)
+                        bonuses(awakeAttribute(CInt(options(s)(a).SelectedItem.Value))) += CInt(options(s)(a + 1).SelectedItem.Value)
                     End If
                 Next
             End If
@@ -323,7 +320,7 @@ Partial Public Class frmSim
         ' blessings need no item.
         Dim blessings() As ComboBox = {lstCloakBlessType, lstCloakBlessVal, lstSuitBlessType, lstSuitBlessVal, lstSuitBlessType0, lstSuitBlessVal0, lstSuitBlessType1, lstSuitBlessVal1, lstSuitBlessType2, lstSuitBlessVal2}
         For a As Integer = 0 To blessings.Length - 1 Step 2
-            bonuses(awakes(CInt(blessings(a).SelectedItem.Value))) += CInt(blessings(a + 1).SelectedItem.Value)
+            bonuses(awakeAttribute(CInt(blessings(a).SelectedItem.Value))) += CInt(blessings(a + 1).SelectedItem.Value)
         Next
 
         For Each ring() As ComboBox In New ComboBox()() {New ComboBox() {lstRing1Name, lstRing1Refine}, New ComboBox() {lstRing2Name, lstRing2Refine}}

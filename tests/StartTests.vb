@@ -17,7 +17,7 @@ Public Class StartTests
     <Fact>
     Public Sub WindowOpensWithEveryListFilledAndANewCharacter()
         Using f = Sim.Open()
-            Dim empty = Sim.AllControls(f).OfType(Of ComboBox)().Where(Function(c) c.Items.Count = 0 AndAlso c IsNot f.lstMobs AndAlso c IsNot f.txtName AndAlso c IsNot f.lstSecName).Select(Function(c) c.Name).ToArray()
+            Dim empty = Sim.AllControls(f).OfType(Of ComboBox)().Where(Function(c) c.Items.Count = 0 AndAlso c IsNot f.lstMobs AndAlso c IsNot f.txtName).Select(Function(c) c.Name).ToArray()
             Assert.Empty(empty)
             Assert.Equal(121, f.lstLevel.Items.Count)
             Assert.Equal("1", f.lstLevel.SelectedItem.Value)
