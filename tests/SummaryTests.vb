@@ -33,6 +33,39 @@ Public Class SummaryTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A sword adds (STR - 12) x 4.5 + level x 1.1 to its range (1 ~ 2 while the item table holds
+    ''' no figures); refine +10 raises it by 20% and adds 10 ^ 1.5. A suit at +10 adds a quarter
+    ''' of its middle defense.
+    ''' </summary>
+    <Fact>
+    Public Sub ItemChangesItsFigures()
+        Using f = Sim.Open()
+            f.lstPriName.SelectedIndex = f.lstPriName.FindStringExact("1 Sword: Wooden Sword")
+            Assert.Contains("Attack 15 (max 16)", f.txtOut.Text)
+            f.lstPriRefine.SelectedIndex = 10
+            Assert.Contains("Attack 49 (max 50)", f.txtOut.Text)
+            f.lstSuitName.SelectedIndex = 1
+            f.lstSuitRefine.SelectedIndex = 10
+            Assert.Contains("Defense 8 ", f.txtOut.Text)
+            Assert.Contains("HP 230  MP 63  FP 32", f.txtOut.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Each weapon kind adds the game's share of STR, DEX or INT and level to its range.
+    ''' </summary>
+    <Fact>
+    Public Sub AttackFollowsTheWeaponKind()
+        Using f = Sim.Open()
+            For Each weapon In {"Big Sword: 15 (max 16)", "Axe: 18 (max 19)", "Staff: 6 (max 7)", "Wand: 32 (max 33)", "Stick: 17 (max 18)", "Knuckle: 27 (max 28)", "Bow: 6 (max 7)", "Yo-Yo: 14 (max 15)"}
+                Dim kind = Split(weapon, ": ")
+                f.lstPriName.SelectedIndex = f.lstPriName.FindStringExact("120 " & kind(0) & ": Ultimate Ancient " & If(kind(0) = "Big Sword", "Two-hand Sword", If(kind(0) = "Axe", "One-hand Axe", kind(0))))
+                Assert.Contains("Attack " & kind(1), f.txtOut.Text)
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ManualBonusAndApplyChangeTheSummary()
         Using f = Sim.Open()
