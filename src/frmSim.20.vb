@@ -12,7 +12,6 @@ Partial Public Class frmSim
         If jobChanged Then fillAllBuffs()
         checkBuffs()
         checkSuit()
-        checkSetRefine()
         checkPet()
         generateReport()
         setNiceCode(getCharacterCode())
@@ -95,7 +94,7 @@ Partial Public Class frmSim
             Case 7 'stick
                 plus = Fix((c.str - 10) * 3.0 + c.lv * 1.3)
             Case 8 'knuckle
-                plus = Fix((c.str - 10) * 5.0 + c.lv * 1.2) + bonuses(55)
+                plus = Fix((c.str - 10) * 5.0 + c.lv * 1.2) + bonuses(40) + bonuses(55)
             Case 9 'bow
                 plus = Fix(((c.dex - 14) * 4.0 + c.lv * 1.3 + c.str * 0.2) * 0.7) + bonuses(19) + bonuses(54)
             Case 10 'yo-yo
@@ -123,8 +122,9 @@ Partial Public Class frmSim
         Dim armor As Integer = getArmorDefense(lstSuitName, lstSuitRefine) + getArmorDefense(lstHelmName, lstHelmRefine) + getArmorDefense(lstGauntName, lstGauntRefine) + getArmorDefense(lstBootName, lstBootRefine) + getArmorDefense(lstSecName, lstSecRefine)
         c.def = Fix(Math.Max(0, Fix((c.lv * 2 + c.sta \ 2) / 2.8 - 4 + (c.sta - 14) * fDef(job)) + armor \ 4 + bonuses(3)) * (1 + bonuses(17) / 100))
 
-        c.mblk = Fix(c.dex / 8 * fBlock(job)) + bonuses(22)
-        c.rblk = Fix(c.dex / 8 * fBlock(job)) + bonuses(22)
+        ' Block% (22) counts for both, Melee Block% (68) and Ranged Block% (69) for one.
+        c.mblk = Fix(c.dex / 8 * fBlock(job)) + bonuses(22) + bonuses(68)
+        c.rblk = Fix(c.dex / 8 * fBlock(job)) + bonuses(22) + bonuses(69)
         Return c
     End Function
 

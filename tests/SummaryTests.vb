@@ -129,14 +129,21 @@ Public Class SummaryTests
         End Using
     End Sub
 
-    ''' <summary>Flat bonuses come first, then their percent with All Stats %.</summary>
+    ''' <summary>
+    ''' Flat bonuses come first, then their percent with All Stats %; Block% counts for both
+    ''' ranges, Melee and Ranged Block% for their own.
+    ''' </summary>
     <Fact>
-    Public Sub StatPercentsApplyAfterFlatBonuses()
+    Public Sub BonusesEnterTheirFigures()
         Using f = Sim.Open()
             ApplyBonus(f, 4, "5")
             ApplyBonus(f, 56, "10")
             ApplyBonus(f, 10, "10")
             Assert.Contains("STR 24  STA 16  DEX 16  INT 16", f.txtOut.Text)
+            ApplyBonus(f, 22, "2")
+            ApplyBonus(f, 68, "5")
+            ApplyBonus(f, 69, "7")
+            Assert.Contains("Block 7% melee, 9% ranged", f.txtOut.Text)
         End Using
     End Sub
 End Class
