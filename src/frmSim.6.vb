@@ -30,6 +30,7 @@ Partial Public Class frmSim
         lstCharDummy.Items.Add(New ListItem("-7", "7"))
         lstCharDummy.Items.Add(New ListItem("-8", "8"))
         lstCharDummy.Items.Add(New ListItem("-9", "9"))
+        txtName.Items.Clear()
 
         If File.Exists("chars.txt") Then
             Dim num As Integer
