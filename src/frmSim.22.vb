@@ -28,9 +28,9 @@ Partial Public Class frmSim
             ' The code box keeps the code that failed.
             codeCharacter(New codizer(oldCode), True, 1)
             lblCodeWarning.Text = "This character code can't be read: it is empty or names an entry its list doesn't have."
+        Finally
+            LOCK = wasLocked
         End Try
-
-        LOCK = wasLocked
     End Sub
 
     ''' <summary>
