@@ -18,6 +18,11 @@ Public Class CodeTests
             Assert.Equal({"15", "62", "15", "92"}, {f.lstSTR, f.lstSTA, f.lstDEX, f.lstINT}.Select(Function(c) CStr(c.SelectedItem.Value)))
             Assert.Equal(62, f.lstPriName.SelectedIndex)
             Assert.Equal("+8", f.lstPriRefine.Text)
+            ' The descriptions follow the loaded options as they follow a user's choice.
+            Dim desc = f.lblPriDesc.Text
+            f.lstPriRefine.SelectedIndex = 0
+            f.lstPriRefine.SelectedIndex = 8
+            Assert.Equal(desc, f.lblPriDesc.Text)
         End Using
     End Sub
 
@@ -38,7 +43,8 @@ Public Class CodeTests
     <Fact>
     Public Sub CodeWrittenByTheProgramLoadsBackIntoTheSameCharacter()
         Using f = Sim.Open()
-            f.lstCharacters.SelectedIndex = 7
+            f.lstCharacters.SelectedIndex = 2
+            Assert.Equal("", f.lblCodeWarning.Text)
             ' Some of what version 0 lacks.
             f.lstHatAwakeType2.SelectedIndex = 9
             f.lstCardTypeSec4.SelectedIndex = 5
