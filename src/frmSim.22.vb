@@ -177,10 +177,12 @@ Partial Public Class frmSim
         If reading Then lstPetA_SelectedIndexChanged(Nothing, Nothing)
         codeList(cd, reading, 4, lstPetS)
 
-        ' The Limited tab: the ticket, the linkers, then the other boxes in their tab order.
-        codeCheck(cd, reading, chkTicket)
+        ' The Limited tab: a bit every code sets (no control known), the linkers, then the boxes in
+        ' their tab order, which the presets bear out: the ticket (checked by default) is the one
+        ' box of the new character, Delmar's are the two INT medicines.
+        codeNumber(cd, reading, 1, 1)
         txtLinkers.Value = codeNumber(cd, reading, txtLinkers.Value, 4)
-        codeCheck(cd, reading, chkAmp1, chkAmp2, chkAmp3, chkUpcut, chkMedDEX, chkSMedSTA, chkMedSTA, chkSMedSTR, chkMedSTR, chkEel, chkHamstern, chkVelocity, chkMedMAtk, chkSMedINT, chkMedINT, chkSMedDEX, chkMedEvade, chkMedDef, chkMedHitRate, chkSMedDef, chkMedResist, chkMedCritRate, chkBeauDK, chkMedCritDmg, chkBlueBalloon, chkMedASpd, chkMedMP, chkBeauSM, chkSkyBlueCC, chkMedMotion, chkBeauFL, chkPinkBalloon, chkGreenCC, chkYellowBalloon, chkBlueCC, chkPinkCC, chkRedCC, chkOrangeCC, chkYellowCC, chkPurpleCC, chkWhiteCC, chkGrayCC, chkLinkAttack, chkLord, chkSugar, chkFlash, chkFUN, chkFOR, chkFLY, chkExpand, chkPumpkin)
+        codeCheck(cd, reading, chkTicket, chkAmp1, chkAmp2, chkAmp3, chkUpcut, chkMedDEX, chkSMedSTA, chkMedSTA, chkSMedSTR, chkMedSTR, chkEel, chkHamstern, chkVelocity, chkMedMAtk, chkSMedINT, chkMedINT, chkSMedDEX, chkMedEvade, chkMedDef, chkMedHitRate, chkSMedDef, chkMedResist, chkMedCritRate, chkBeauDK, chkMedCritDmg, chkBlueBalloon, chkMedASpd, chkMedMP, chkBeauSM, chkSkyBlueCC, chkMedMotion, chkBeauFL, chkPinkBalloon, chkGreenCC, chkYellowBalloon, chkBlueCC, chkPinkCC, chkRedCC, chkOrangeCC, chkYellowCC, chkPurpleCC, chkWhiteCC, chkGrayCC, chkLinkAttack, chkLord, chkSugar, chkFlash, chkFUN, chkFOR, chkFLY, chkExpand, chkPumpkin)
         If version = 0 Then Exit Sub
 
         ' What version 0 lacks.

@@ -18,6 +18,8 @@ Public Class CodeTests
             Assert.Equal({"15", "62", "15", "92"}, {f.lstSTR, f.lstSTA, f.lstDEX, f.lstINT}.Select(Function(c) CStr(c.SelectedItem.Value)))
             Assert.Equal(62, f.lstPriName.SelectedIndex)
             Assert.Equal("+8", f.lstPriRefine.Text)
+            Assert.Equal(6D, f.txtLinkers.Value)
+            Assert.Equal({"chkMedINT", "chkSMedINT", "chkTicket"}, f.tabLimited.Controls.OfType(Of CheckBox)().Where(Function(c) c.Checked).Select(Function(c) c.Name).OrderBy(Function(n) n))
             ' The descriptions follow the loaded options as they follow a user's choice.
             Dim desc = f.lblPriDesc.Text
             f.lstPriRefine.SelectedIndex = 0
