@@ -270,9 +270,11 @@ Partial Public Class frmSim
         If reading Then setAwakeValues(awakeType, awakeVal)
         If reading AndAlso version = 0 Then
             Dim v As Integer = cd.GetInteger(7) - 27
-            For a As Integer = 0 To awakeVal.Items.Count - 1
-                If CInt(awakeType.SelectedItem.Value) <= 4 AndAlso CInt(awakeVal.Items(a).Value) = v Then awakeVal.SelectedIndex = a
-            Next
+            If CInt(awakeType.SelectedItem.Value) <= 4 Then
+                For a As Integer = 0 To awakeVal.Items.Count - 1
+                    If CInt(awakeVal.Items(a).Value) = v Then awakeVal.SelectedIndex = a
+                Next
+            End If
         Else
             codeList(cd, reading, 7, awakeVal)
         End If

@@ -47,6 +47,8 @@ Public Class CodeTests
         Using f = Sim.Open()
             f.lstCharacters.SelectedIndex = 2
             Assert.Equal("", f.lblCodeWarning.Text)
+            ' Version 0 held Aldren's STA awakening (type 2) as 43, the value + 27.
+            Assert.Equal("+16", f.lstPriAwakeVal1.Text)
             ' Some of what version 0 lacks.
             f.lstHatAwakeType2.SelectedIndex = 9
             f.lstCardTypeSec4.SelectedIndex = 5
