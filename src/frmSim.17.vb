@@ -111,8 +111,8 @@ Partial Public Class frmSim
         setRing(lstRing1Name, lstRing1Refine, lblRing1Desc)
         fillList(lstRing2Name, "", "STR Ring", "STA Ring", "DEX Ring", "INT Ring", "All Stats Ring +1", "All Stats Ring +3", "All Stats Ring II +1")
         setRing(lstRing2Name, lstRing2Refine, lblRing2Desc)
-        fillList(lstEar1Name, "", "Attack Earring", "Defense Earring", "HP Earring", "Critical Earring")
-        fillList(lstEar2Name, "", "Attack Earring", "Defense Earring", "HP Earring", "Critical Earring")
+        fillList(lstEar1Name, "", "Attack Earring", "Defense Earring", "HP Earring", "Critical Earring", "MP Earring", "Hit Rate Earring")
+        fillList(lstEar2Name, "", "Attack Earring", "Defense Earring", "HP Earring", "Critical Earring", "MP Earring", "Hit Rate Earring")
         fillList(lstNecklaceName, "", "Magic Necklace", "HP Necklace", "Defense Necklace", "Hit Rate Necklace")
 
         fillList(lstPetName, "", "Lion", "Rabbit", "Fox", "Tiger", "Dragon", "Griffin", "Unicorn")

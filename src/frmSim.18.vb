@@ -13,10 +13,10 @@ Partial Public Class frmSim
     Private Function getEquipItem(ByVal id As Integer) As equipItem
         If id = 0 Then Return Nothing
         ' Weapon families as types 1 to 10 (getEquipItemInfo), shields as 0; Big Sword, Big Axe,
-        ' Staff, Knuckle, Bow and Yo-Yo need both hands. The every-job block hands out the
+        ' Staff, Bow and Yo-Yo need both hands. The every-job block hands out the
         ' families whose job is given here.
         Dim families() As String = {"Shield", "Sword", "Axe", "Big Sword", "Big Axe", "Staff", "Wand", "Stick", "Knuckle", "Bow", "Yo-Yo"}
-        Dim familyHands() As Integer = {1, 1, 1, 2, 2, 2, 1, 1, 2, 2, 2}
+        Dim familyHands() As Integer = {1, 1, 1, 2, 2, 2, 1, 1, 1, 2, 2}
         Dim familyJob() As Integer = {0, 0, 0, 6, 6, 2, 2, 3, 3, 4, 4}
         ' The first value of each job block of buildJobStuff: every job, then jobs 1 to 12, once
         ' for both genders, once in the male branch and once in the female one. Block n is for
@@ -105,11 +105,17 @@ Partial Public Class frmSim
                     If item IsNot Nothing AndAlso (item.type = 1 OrElse item.type = 2) Then lstSecName.Items.Add(entry)
                 Next
             End If
-            lstSecName.Items.Add(New ListItem("60 Shield: Guardian Shield", "1642"))
-            lstSecName.Items.Add(New ListItem("75 Shield: Historic Shield", "1643"))
-            lstSecName.Items.Add(New ListItem("90 Shield: Angel Shield", "1644"))
-            lstSecName.Items.Add(New ListItem("105 Shield: Legendary Golden Shield", "1645"))
-            lstSecName.Items.Add(New ListItem("120 Shield: Bloody Shield", "1646"))
+            lstSecName.Items.Add(New ListItem("1 Shield: Wooden Shield", "1642"))
+            lstSecName.Items.Add(New ListItem("10 Shield: Buckler", "1643"))
+            lstSecName.Items.Add(New ListItem("20 Shield: Round Shield", "1644"))
+            lstSecName.Items.Add(New ListItem("30 Shield: Iron Shield", "1645"))
+            lstSecName.Items.Add(New ListItem("40 Shield: Steel Shield", "1646"))
+            lstSecName.Items.Add(New ListItem("50 Shield: Knight Shield", "1647"))
+            lstSecName.Items.Add(New ListItem("60 Shield: Guardian Shield", "1648"))
+            lstSecName.Items.Add(New ListItem("75 Shield: Historic Shield", "1649"))
+            lstSecName.Items.Add(New ListItem("90 Shield: Angel Shield", "1650"))
+            lstSecName.Items.Add(New ListItem("105 Shield: Legendary Golden Shield", "1651"))
+            lstSecName.Items.Add(New ListItem("120 Shield: Bloody Shield", "1652"))
         End If
         lstSecName.SelectedIndex = 0
         lstSecName_SelectedIndexChanged(Nothing, Nothing)
@@ -215,10 +221,11 @@ Partial Public Class frmSim
     End Sub
 
     ''' <summary>
-    ''' Attribute ids of the earrings (Attack, Defense, HP, Critical Rate) and the necklaces (Magic
-    ''' Attack, HP, Defense, Hit Rate) by their list values 1 to 4; each gives getAccessoryBonus.
+    ''' Attribute ids of the earrings (Attack, Defense, HP, Critical Rate, MP, Hit Rate) by their
+    ''' list values 1 to 6 and of the necklaces (Magic Attack, HP, Defense, Hit Rate) by 1 to 4;
+    ''' each gives getAccessoryBonus.
     ''' </summary>
-    Private ReadOnly earringAttributes() As Integer = {0, 28, 3, 1, 8}
+    Private ReadOnly earringAttributes() As Integer = {0, 28, 3, 1, 8, 60, 14}
     Private ReadOnly necklaceAttributes() As Integer = {0, 33, 1, 3, 14}
 
     Private Sub setAccessoryDesc(ByRef lstName As ComboBox, ByRef lstRefine As ComboBox, ByRef lblDesc As Label, ByVal attributes() As Integer)

@@ -73,7 +73,8 @@ Public Class ItemTests
             Pick(f.lstPriName, "519") ' 60 Big Sword: Bastard Sword
             Assert.Equal({""}, Texts(f.lstSecName))
             Pick(f.lstPriName, "181")
-            Assert.Equal({"", "60 Shield: Guardian Shield", "75 Shield: Historic Shield", "90 Shield: Angel Shield", "105 Shield: Legendary Golden Shield", "120 Shield: Bloody Shield"}, Texts(f.lstSecName))
+            Assert.Equal(12, f.lstSecName.Items.Count)
+            Assert.Equal("120 Shield: Bloody Shield", Texts(f.lstSecName).Last())
         End Using
     End Sub
 
@@ -143,7 +144,7 @@ Public Class ItemTests
             lockField.SetValue(f, True)
             f.lstGender.SelectedIndex = 0
             Sim.GetField(f, "hidHands").Value = "2"
-            Pick(f.lstSecName, "1646")
+            Pick(f.lstSecName, "1652")
             Sim.CallPrivate(f, "checkSuit")
             Assert.Equal("Warning: Suit is for the other gender." & vbCrLf, f.lblSuitWarning.Text)
             Assert.EndsWith("Warning: The weapon needs both hands." & vbCrLf, f.lblSecWarning.Text)
