@@ -154,7 +154,7 @@ Partial Public Class frmSim
         If lstHero.SelectedIndex > 0 Then s &= " (" & lstHero.Text & ")"
         s &= vbNewLine & "STR " & chr.str & "  STA " & chr.sta & "  DEX " & chr.dex & "  INT " & chr.int & vbNewLine
         s &= "HP " & chr.hp & "  MP " & chr.mp & "  FP " & chr.fp & vbNewLine
-        s &= "Attack " & chr.avgAtk & " (max " & chr.atk & ")  Speed " & chr.aspd & "%" & vbNewLine
+        s &= "Attack " & chr.avgAtk & " (max " & chr.atk & ")  Attack Speed " & chr.aspd & "%" & vbNewLine
         s &= "Defense " & chr.def & "  Critical " & chr.crit & "%" & vbNewLine
         s &= "Block " & chr.mblk & "% melee, " & chr.rblk & "% ranged" & vbNewLine
 

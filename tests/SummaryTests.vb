@@ -14,7 +14,7 @@ Public Class SummaryTests
     Public Sub NewCharacterSummaryShowsItsBaseFigures()
         Using f = Sim.Open()
             Assert.Contains("Level 1 Vagrant" & vbNewLine & "STR 15  STA 15  DEX 15  INT 15" & vbNewLine & "HP 230  MP 63  FP 32" & vbNewLine & "Attack ", f.txtOut.Text)
-            Assert.Contains("  Speed 42%" & vbNewLine & "Defense 0  Critical 1%" & vbNewLine & "Block 0% melee, 0% ranged", f.txtOut.Text)
+            Assert.Contains("  Attack Speed 42%" & vbNewLine & "Defense 0  Critical 1%" & vbNewLine & "Block 0% melee, 0% ranged", f.txtOut.Text)
         End Using
     End Sub
 
@@ -125,7 +125,7 @@ Public Class SummaryTests
             Assert.Contains("Critical 40%", f.txtOut.Text)
             Assert.Contains("Block 8% melee, 8% ranged", f.txtOut.Text)
             f.lstJob.SelectedIndex = 5
-            Assert.Contains("Speed 62%" & vbNewLine & "Defense 42  Critical 10%" & vbNewLine & "Block 18% melee, 18% ranged", f.txtOut.Text)
+            Assert.Contains("Attack Speed 62%" & vbNewLine & "Defense 42  Critical 10%" & vbNewLine & "Block 18% melee, 18% ranged", f.txtOut.Text)
         End Using
     End Sub
 
