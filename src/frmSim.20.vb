@@ -10,6 +10,7 @@ Partial Public Class frmSim
         lstCharacter_SelectedIndexChanged(Nothing, Nothing)
         buildJobStuff()
         If jobChanged Then fillAllBuffs()
+        lstSkill_SelectedIndexChanged(Nothing, Nothing)
         checkBuffs()
         checkSuit()
         checkPet()

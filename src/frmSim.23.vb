@@ -114,8 +114,6 @@ Partial Public Class frmSim
             Next
         Next
 
-        ' The lists may have gone back to 0, so the warning follows them.
-        lstSkill_SelectedIndexChanged(Nothing, Nothing)
     End Sub
 
     ''' <summary>

@@ -10,7 +10,7 @@ dll="$PWD/tests/bin/Release/net48/FlyffCharacterSimulator.Tests.dll"
 export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all
 log=$(mktemp)
 # Each run starts in an empty folder, since the program reads and writes chars.txt where it runs.
-(cd "$(mktemp -d)" && xvfb-run -a mono "$runner" "$dll" -noshadow -parallel none) 2>&1 | tee "$log"
+(cd "$(mktemp -d)" && timeout 1800 xvfb-run -a mono "$runner" "$dll" -noshadow -parallel none) 2>&1 | tee "$log"
 rc=${PIPESTATUS[0]}
 line=$(grep -Eo 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' "$log" | tail -n 1)
 if [ -z "$line" ]; then echo "0 passed, 1 failed"; exit 1; fi
