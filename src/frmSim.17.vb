@@ -139,12 +139,12 @@ Partial Public Class frmSim
             bonusLabel(a) = New Label()
             bonusLabel(a).AutoSize = lblBonus.AutoSize
             bonusLabel(a).Font = lblBonus.Font
-            bonusLabel(a).Location = New Point(lblBonus.Left + ((a - 1) \ 37) * 286, 32 + ((a - 1) Mod 37) * 16)
+            bonusLabel(a).Location = New Point(lblBonus.Left + ((a - 1) \ 37) * 280, 32 + ((a - 1) Mod 37) * 16)
             bonusLabel(a).Text = getAttributeText(a, 0)
             bonusText(a) = New TextBox()
             bonusText(a).Font = txtBonus.Font
-            bonusText(a).Size = txtBonus.Size
-            bonusText(a).Location = New Point(bonusLabel(a).Left + 170, bonusLabel(a).Top - 2)
+            bonusText(a).Size = New Size(75, txtBonus.Height)
+            bonusText(a).Location = New Point(bonusLabel(a).Left + 200, bonusLabel(a).Top - 2)
             AddHandler bonusText(a).TextChanged, AddressOf txtBonus_TextChanged
             tabManBonus.Controls.Add(bonusLabel(a))
             tabManBonus.Controls.Add(bonusText(a))
