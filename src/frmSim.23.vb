@@ -15,7 +15,7 @@ Partial Public Class frmSim
             "Reflect Damage%", "Block%", "Magic Resistance%", "STA%", "STA", "Critical Damage%", "Decrease Casting Time%", "Attack", "Evade%", "Electric Mastery%", _
             "Fire Mastery%", "Wind Mastery%", "Magic Attack", "Overall Damage%", "Rage Attack", "Rage Defense%", "Heal", "Heal Rate%", "Prevention%", "Knuckle Attack", _
             "HP Recovery", "Special Effect", "Asmodeus Attack%", "Earth Mastery%", "Water Mastery%", "Damage Avoidance", "Enchant Poison%", "Enchant Blood%", "Enchant Absorb%", "Eye of the Hawk%", _
-            "Special One-handed Attack", "Special Two-handed Attack", "Special Yo-Yo Attack", "Special Bow Attack", "Special Knuckle Attack", "STR%", "Blood Suck%", "PvP Damage%", "Decrease FP/MP Use%", "MP", _
+            "Special One-handed Attack", "Special Two-handed Attack", "Special Yo-Yo Attack", "Special Bow Attack", "Special Knuckle Attack", "STR%", "Blood Suck%", "PvP Damage%", "Decrease FP and MP Use%", "MP", _
             "FP", "Jump%", "Element Attack", "MP Recovery", "FP Recovery", "Magic Attack%", "Critical Resist%", "Melee Block%", "Ranged Block%", "Skill Damage%", _
             "PvE Damage%", "EXP%", "Drop Rate%"}
         Dim name As String = names(type)
