@@ -93,7 +93,7 @@ Partial Public Class frmSim
         If sender IsNot Nothing Then LOCK = True
 
         ' Buff Pang casts the assist's party buffs.
-        addBuffs(New Integer() {-14, -22, -19, -25, -23, -17, -16, -20, -24})
+        cmdBuffAss_Click(Nothing, Nothing)
 
         If sender IsNot Nothing Then
             runCharacterCheck()
