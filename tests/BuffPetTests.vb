@@ -2,13 +2,6 @@
 ''' The Buffs &amp; Pet tab and the Limited tab: buff rows, buff buttons, the pet and the consumables.
 ''' </summary>
 Public Class BuffPetTests
-    Private Shared Sub Pick(ByVal lst As ComboBox, ByVal value As String)
-        For i As Integer = 0 To lst.Items.Count - 1
-            If DirectCast(lst.Items(i), frmSim.ListItem).Value = value Then lst.SelectedIndex = i : Return
-        Next
-        Throw New ArgumentException(value & " is not in " & lst.Name)
-    End Sub
-
     Private Shared Function Value(ByVal lst As ComboBox) As String
         Return DirectCast(lst.SelectedItem, frmSim.ListItem).Value
     End Function

@@ -2,13 +2,6 @@
 ''' Hand items, armor and accessories, driven through their lists as a user would.
 ''' </summary>
 Public Class ItemTests
-    Private Shared Sub Pick(ByVal lst As ComboBox, ByVal value As String)
-        For i As Integer = 0 To lst.Items.Count - 1
-            If lst.Items(i).Value = value Then lst.SelectedIndex = i : Return
-        Next
-        Throw New ArgumentException(lst.Name & " holds no " & value)
-    End Sub
-
     Private Shared Function Texts(ByVal lst As ComboBox) As String()
         Return lst.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToArray()
     End Function

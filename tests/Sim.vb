@@ -12,6 +12,16 @@ Friend Module Sim
         Return f
     End Function
 
+    ''' <summary>
+    ''' Chooses the entry of lst whose value is value, as a user would.
+    ''' </summary>
+    Friend Sub Pick(ByVal lst As ComboBox, ByVal value As String)
+        For i As Integer = 0 To lst.Items.Count - 1
+            If DirectCast(lst.Items(i), frmSim.ListItem).Value = value Then lst.SelectedIndex = i : Return
+        Next
+        Throw New ArgumentException(lst.Name & " holds no " & value)
+    End Sub
+
     Friend Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Dim m As MethodInfo = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public)
         Return m.Invoke(target, args)
