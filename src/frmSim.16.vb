@@ -486,7 +486,7 @@ Partial Public Class frmSim
             End While
 
             offset = c
-            chunk = d
+            chunk = d - 1
 
             Return code
         End Function

@@ -125,7 +125,8 @@ Public Class CodeTests
     ''' <summary>
     ''' Values go in lowest bit first and come back in the same order, across chunk boundaries;
     ''' higher bits than the width are dropped; the text covers whole 32-bit chunks at 6 bits a
-    ''' character ("-" is 0, "*" is 63); characters outside the alphabet take no bits.
+    ''' character ("-" is 0, "*" is 63); characters outside the alphabet take no bits; ToString
+    ''' leaves the write cursor where it was.
     ''' </summary>
     <Fact>
     Public Sub CodizerRoundTripRules()
@@ -134,8 +135,10 @@ Public Class CodeTests
         cd.AddInteger(1, 1) : cd.AddInteger(120, 7) : cd.AddInteger(70, 6) : cd.AddInteger(300, 9) : cd.AddInteger(511, 9) : cd.AddInteger(5, 3)
         Dim code As String = cd.ToString()
         Assert.Equal(11, code.Length)
-        cd = Activator.CreateInstance(codizer, " " & code.Insert(4, "!? "))
-        Assert.Equal({1, 120, 6, 300, 511, 5}, {cd.GetInteger(1), cd.GetInteger(7), cd.GetInteger(6), cd.GetInteger(9), cd.GetInteger(9), cd.GetInteger(3)})
+        ' Writing goes on where it stopped before ToString.
+        cd.AddInteger(42, 6)
+        cd = Activator.CreateInstance(codizer, " " & cd.ToString().Insert(4, "!? "))
+        Assert.Equal({1, 120, 6, 300, 511, 5, 42}, {cd.GetInteger(1), cd.GetInteger(7), cd.GetInteger(6), cd.GetInteger(9), cd.GetInteger(9), cd.GetInteger(3), cd.GetInteger(6)})
         cd = Activator.CreateInstance(codizer, "*-")
         Assert.Equal({63, 0}, {cd.GetInteger(6), cd.GetInteger(6)})
     End Sub
