@@ -935,7 +935,7 @@ Partial Class frmSim
       Me.Label13.Location = New System.Drawing.Point(10, 569)
       Me.Label13.Name = "Label13"
       Me.Label13.Size = New System.Drawing.Size(56, 13)
-      Me.Label13.TabIndex = MAX_ATR
+      Me.Label13.TabIndex = 73
       Me.Label13.Text = "Elite Skills:"
       '
       'lstSkillS21

@@ -103,7 +103,7 @@ Partial Class frmSim
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
         Me.txtMob.Font = New System.Drawing.Font("Courier New", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtMob.Location = New System.Drawing.Point(4, MAX_ATR)
+        Me.txtMob.Location = New System.Drawing.Point(4, 73)
         Me.txtMob.Multiline = True
         Me.txtMob.Name = "txtMob"
         Me.txtMob.ReadOnly = True
