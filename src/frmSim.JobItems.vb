@@ -84,8 +84,8 @@ Partial Public Class frmSim
         Dim blnKnight As Boolean
         Dim blnElementor As Boolean
         Dim blnPsykeeper As Boolean
-        Dim blnBillposter As Boolean
         Dim blnRingmaster As Boolean
+        Dim blnBillposter As Boolean
         Dim blnRanger As Boolean
         Dim blnJester As Boolean
 
@@ -131,10 +131,10 @@ Partial Public Class frmSim
                 blnPsykeeper = True
             Case 9
                 blnAssist = True
-                blnBillposter = True
+                blnRingmaster = True
             Case 10
                 blnAssist = True
-                blnRingmaster = True
+                blnBillposter = True
             Case 11
                 blnAcrobat = True
                 blnRanger = True
@@ -758,11 +758,11 @@ Partial Public Class frmSim
             lstPriName.Items.Add(New ListItem("120 Wand: Ultimate Vampire Wand", "567"))
         End If
 
-        If blnBillposter = True Then
+        If blnRingmaster = True Then
             lstPriName.Items.Add(New ListItem("120 Stick: Ultimate Vampire Stick", "568"))
         End If
 
-        If blnRingmaster = True Then
+        If blnBillposter = True Then
             lstPriName.Items.Add(New ListItem("120 Knuckle: Ultimate Vampire Knuckle", "569"))
         End If
 
@@ -1234,7 +1234,7 @@ Partial Public Class frmSim
                 lstBootName.Items.Add(New ListItem("107: Hellieng Boots", "951"))
                 lstBootName.Items.Add(New ListItem("120: Twilight Boots", "952"))
             End If
-            If blnBillposter = True Then
+            If blnRingmaster = True Then
                 lstHelmName.Items.Add(New ListItem("59: Mectic Helmet", "953"))
                 lstHelmName.Items.Add(New ListItem("71: Havey Helmet", "954"))
                 lstHelmName.Items.Add(New ListItem("75: Pact Helmet", "955"))
@@ -1280,7 +1280,7 @@ Partial Public Class frmSim
                 lstBootName.Items.Add(New ListItem("120: Revenio Boots", "992"))
             End If
 
-            If blnRingmaster = True Then
+            If blnBillposter = True Then
                 lstHelmName.Items.Add(New ListItem("59: Oriene Helmet", "993"))
                 lstHelmName.Items.Add(New ListItem("71: Phasleb Helmet", "994"))
                 lstHelmName.Items.Add(New ListItem("75: Alext Helmet", "995"))
@@ -1854,7 +1854,7 @@ Partial Public Class frmSim
                 lstBootName.Items.Add(New ListItem("120: Twilight Boots", "1481"))
             End If
 
-            If blnBillposter = True Then
+            If blnRingmaster = True Then
                 lstHelmName.Items.Add(New ListItem("59: Mecarine Helmet", "1482"))
                 lstHelmName.Items.Add(New ListItem("71: Hanel Helmet", "1483"))
                 lstHelmName.Items.Add(New ListItem("75: Paxt Helmet", "1484"))
@@ -1901,7 +1901,7 @@ Partial Public Class frmSim
                 lstBootName.Items.Add(New ListItem("120: Revenio Boots", "1521"))
             End If
 
-            If blnRingmaster = True Then
+            If blnBillposter = True Then
                 lstHelmName.Items.Add(New ListItem("59: Orgon Helmet", "1522"))
                 lstHelmName.Items.Add(New ListItem("71: Phaisel Helmet", "1523"))
                 lstHelmName.Items.Add(New ListItem("75: Ales Helmet", "1524"))
