@@ -140,7 +140,7 @@ Partial Public Class frmSim
         Dim m As Single
         Dim f As Integer
         Dim e As Single
-        Dim aK As Single = 1.1333333
+        Dim tickMinutes As Single = 1.1333333
         ' The labels are reset first so that every early exit below leaves "-" instead of a stale
         ' result.
         lblPetLevelTime.Text = "-"
@@ -154,7 +154,7 @@ Partial Public Class frmSim
 
         ' m is the number of minutes for a full level at the chosen rate. The base rate 0.25 gives
         ' 100 / 0.25 * 1.1333333 ≈ 453.33 minutes, and rate 0.125 doubles that to about 906.67.
-        m = 100 / rate * aK
+        m = 100 / rate * tickMinutes
         e = Val(txtPetExp.Text)
         ' Val returns 0 for text that does not start with a number, so empty or non-numeric input
         ' counts as 0% instead of exiting. Only numbers outside 0..99.99 leave both labels at "-".
@@ -181,14 +181,14 @@ Partial Public Class frmSim
 
     Private Sub txtBonus_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBonus.TextChanged
         Dim x As System.Windows.Forms.TextBox
-        Dim lenID As Integer
+        Dim bonusId As Integer
         x = sender
         'find array ID
-        lenID = -1
-        ' Slots start at 1. lenID stays -1 when the sender is not one of the bonusText boxes.
+        bonusId = -1
+        ' Slots start at 1. bonusId stays -1 when the sender is not one of the bonusText boxes.
         For a As Integer = 1 To MAX_ATR
             If bonusText(a) Is x Then
-                lenID = a
+                bonusId = a
                 Exit For
             End If
         Next

@@ -4051,15 +4051,15 @@ Partial Public Class frmSim
         ' upper bound -1. In VB that is a valid empty array, so the caller gets a zero-length
         ' array, never Nothing. For example, 3 kept monsters give a bound of 2 and an array of 3
         ' elements.
-        Dim comMergedMobArray(thisMonsterPosition - 1) As monster
+        Dim keptMobArray(thisMonsterPosition - 1) As monster
         ' Only the filled slots, 0 to thisMonsterPosition - 1, are copied. The unused tail of the
         ' working buffer is dropped, so the result holds no empty entries.
         For i As Integer = 0 To thisMonsterPosition - 1 Step 1
-            comMergedMobArray(i) = workingBeastArray(i)
+            keptMobArray(i) = workingBeastArray(i)
         Next
         ' The returned array is sized to the exact count and keeps the ascending id order in which
         ' monsters were tested.
-        Return comMergedMobArray
+        Return keptMobArray
     End Function
 
 #End Region
