@@ -678,7 +678,7 @@ Partial Public Class frmSim
         ''' </summary>
         Public Overrides Function ToString() As String
             Dim s As String = "new Monster("
-            s &= """" & Me.name.ToString & """"
+            s &= """" & Me.name & """"
             s &= "," & Me.id.ToString
             s &= "," & Me.level.ToString
             s &= "," & Me.exp.ToString

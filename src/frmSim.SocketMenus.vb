@@ -613,8 +613,7 @@ Partial Public Class frmSim
     ''' </summary>
     Private Sub selectSocketType(ByRef sockType As ComboBox, ByRef sockVal As ComboBox)
         sockVal.Items.Clear()
-        Dim vaa As Integer = sockType.SelectedItem.Value
-        Select Case vaa
+        Select Case CInt(sockType.SelectedItem.Value)
             Case 0
                 ' With no stat there is only a blank gem of value 0, which matches no gem code
                 ' from 1 to 5.
