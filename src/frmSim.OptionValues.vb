@@ -256,13 +256,13 @@ Partial Public Class frmSim
                 ' Int floors before CInt so the result is truncated, not rounded. For example,
                 ' lower 100 at refine 10 gives 100 * 1.2 + Int(31.62) = 151. refine / 50 is
                 ' floating division, so refine 5 adds 10%.
-                Dim aa As Integer = CInt(Int(item.lower * (1 + (refine / 50)) + Int(refine ^ 1.5)))
-                Dim ab As Integer = CInt(Int(item.upper * (1 + (refine / 50)) + Int(refine ^ 1.5)))
-                tmpstr &= "Defense: " & aa.ToString & " ~ " & ab.ToString & vbNewLine
+                Dim low As Integer = CInt(Int(item.lower * (1 + (refine / 50)) + Int(refine ^ 1.5)))
+                Dim high As Integer = CInt(Int(item.upper * (1 + (refine / 50)) + Int(refine ^ 1.5)))
+                tmpstr &= "Defense: " & low.ToString & " ~ " & high.ToString & vbNewLine
             Case 1, 2, 3, 4, 5, 6, 7, 8, 9, 10 'weapons
-                Dim aa As Integer = CInt(Int(item.lower * getWeapMul(refine, item.rare) + Int(refine ^ 1.5)))
-                Dim ab As Integer = CInt(Int(item.upper * getWeapMul(refine, item.rare) + Int(refine ^ 1.5)))
-                tmpstr &= "Attack: " & aa.ToString & " ~ " & ab.ToString & vbNewLine
+                Dim low As Integer = CInt(Int(item.lower * getWeapMul(refine, item.rare) + Int(refine ^ 1.5)))
+                Dim high As Integer = CInt(Int(item.upper * getWeapMul(refine, item.rare) + Int(refine ^ 1.5)))
+                tmpstr &= "Attack: " & low.ToString & " ~ " & high.ToString & vbNewLine
 
         End Select
         ' Up to three attributes are listed, each only when its type is above 0.
