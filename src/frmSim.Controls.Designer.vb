@@ -469,4 +469,19 @@ Partial Class frmSim
     Friend WithEvents lstCSPetAwakenVal2 As System.Windows.Forms.ComboBox
     Friend WithEvents lstCSPetAwakenType2 As System.Windows.Forms.ComboBox
     Friend WithEvents lstCSPetAwakenVal1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lstCSPetAwakenType1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' An empty TextBox returns "" from Text, never Nothing. Integer.Parse("") throws
+    ''' FormatException, Integer.TryParse returns False, and Val("") returns 0.
+    ''' </summary>
+    Friend WithEvents txtPetExp As System.Windows.Forms.TextBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents lblPetLevelFeed As System.Windows.Forms.Label
+    Friend WithEvents lblPetLevelTime As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents tabManBonus As System.Windows.Forms.TabPage
+    Friend WithEvents txtBonus As System.Windows.Forms.TextBox
+    Friend WithEvents lblBonus As System.Windows.Forms.Label
+    Friend WithEvents cmdApplyBonus As System.Windows.Forms.Button
 End Class

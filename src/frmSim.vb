@@ -5,22 +5,6 @@ Partial Public Class frmSim
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents lstCSPetAwakenType1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Label57 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' An empty TextBox returns "" from Text, never Nothing. Integer.Parse("") throws
-    ''' FormatException, Integer.TryParse returns False, and Val("") returns 0.
-    ''' </summary>
-    Friend WithEvents txtPetExp As System.Windows.Forms.TextBox
-    Friend WithEvents Label61 As System.Windows.Forms.Label
-    Friend WithEvents lblPetLevelFeed As System.Windows.Forms.Label
-    Friend WithEvents lblPetLevelTime As System.Windows.Forms.Label
-    Friend WithEvents Label58 As System.Windows.Forms.Label
-    Friend WithEvents tabManBonus As System.Windows.Forms.TabPage
-    Friend WithEvents txtBonus As System.Windows.Forms.TextBox
-    Friend WithEvents lblBonus As System.Windows.Forms.Label
-    Friend WithEvents cmdApplyBonus As System.Windows.Forms.Button
-
     ''' <summary>
     ''' A Const in a class with no access modifier is Private to frmSim. Its value is fixed at
     ''' compile time, so changing it takes a rebuild.
